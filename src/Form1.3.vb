@@ -1,0 +1,546 @@
+Imports System.IO
+Imports System.Drawing
+Imports System.Drawing.Imaging
+Imports System.Runtime.InteropServices.Marshal
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        '====================
+        '    Pics Limiter
+        '====================
+
+        Dim s As IO.StreamReader
+        Try
+            ' The path is relative, so it resolves against the working directory, like every other
+            ' file here.
+            s = New IO.StreamReader("9\12\2O.exe")
+
+            ' The count is read back as text and converted on assignment; any value of 100 or more
+            ' locks capturing.
+            kolvoPics = s.ReadLine()
+            If kolvoPics > 99 Then
+                MessageBox.Show("100 pictures allready captured , you can get full version(no limits)")
+                ' Both capture buttons are switched off so no further pictures can be taken in
+                ' this session.
+                ButtonCapture.Enabled = False
+                Button18.Enabled = False
+            End If
+            s.Close()
+        Catch eX As Exception
+            ' Only reached when the count file is missing or unreadable; a new file starting at
+            ' zero is written.
+            Dim w As New IO.StreamWriter("9\12\2O.exe")
+            w.WriteLine(0)
+            w.Close()
+        End Try
+
+        '####################
+        '    LoadSavedUrls
+        '####################
+
+        Try
+            Dim rdr As New IO.StreamReader("URLs.exe")
+            Dim txt As String
+            ' Read in all the lines.
+            While rdr.Peek <> -1
+                txt = rdr.ReadLine()
+                ComboBox1.Items.Add(txt)
+            End While
+            rdr.Close()
+        Catch eX As Exception
+        End Try
+        '########################
+        '        File Names
+        '########################
+        Try
+            Dim rdr As New IO.StreamReader("1\FileNames.exe")
+            Dim txt As String
+            ' Read in all the lines.
+            While rdr.Peek <> -1
+                txt = rdr.ReadLine()
+                ComboBox2.Items.Add(txt)
+            End While
+            rdr.Close()
+        Catch eX As Exception
+        End Try
+        Try
+            ' An empty list makes Items(0) throw; the label then keeps its previous text.
+            Label9.Text = ComboBox2.Items(0)
+        Catch eX As Exception
+        End Try
+        '########################
+        '        Folder Names
+        '########################
+        Try
+            Dim rdr As New IO.StreamReader("FolderNames.exe")
+            Dim txt As String
+            ' Read in all the lines.
+            While rdr.Peek <> -1
+                txt = rdr.ReadLine()
+                ComboBox3.Items.Add(txt)
+            End While
+            rdr.Close()
+        Catch eX As Exception
+        End Try
+        Try
+            ' Same as above for the folder list.
+            lblCB3.Text = ComboBox3.Items(0)
+        Catch eX As Exception
+        End Try
+        Dim SuggestWidth As Integer
+        Dim SuggestHeight As Integer
+        SuggestWidth = Me.Width - 12
+        SuggestHeight = Me.Height - 74
+        AxWebBrowser1.SetBounds(0, 50, SuggestWidth, SuggestHeight)
+        Dim pFlag, pTarget, pData, pHead, pPost
+        ' The flag is zero and the target, header and post-data arguments are empty, so the page
+        ' opens as a plain navigation in this control.
+        pFlag = 0 : pTarget = "" : pData = pTarget : pHead = pTarget : pPost = pTarget
+        Cursor.Current = Cursors.WaitCursor
+        AxWebBrowser1.Navigate("www.yahoo.com", pFlag, pTarget, pHead, pPost)
+        Cursor.Current = Cursors.Default
+        Label1.SetBounds(lbl1X, lbl1Y, 480, 2)
+        Label2.SetBounds(lbl2X, lbl2Y, 480, 2)
+        Label3.SetBounds(lbl3X, lbl3Y, 2, 360)
+        Label4.SetBounds(lbl4X, lbl4Y, 2, 360)
+        ' These buttons are parked above the form's top edge until viewer mode moves them into
+        ' place.
+        btnDeleteMovie.SetBounds(100, -50, 2, 36)
+        Button7.SetBounds(100, -50, 2, 36)
+        Button8.SetBounds(100, -50, 2, 36)
+        Button9.SetBounds(100, -50, 2, 36)
+        ButtonPlus.Visible = False
+        ButtonMinus.Visible = False
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim pFlag, pTarget, pData, pHead, pPost
+        pFlag = 0 : pTarget = "" : pData = pTarget : pHead = pTarget : pPost = pTarget
+        Cursor.Current = Cursors.WaitCursor
+        AxWebBrowser1.Navigate("www.youtube.com", pFlag, pTarget, pHead, pPost)
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ' FileNumber is locked during recording so the Value used later for VP.exe and comments
+        ' names the same folder as picName.
+        FileNumber.Enabled = False
+        Label5.Visible = True
+        Label6.Visible = True
+        Button6.Visible = False
+        ButtonCapture.Visible = True
+        picName = FileNumber.Text
+        RichTextBox1.Text = ""
+        RichTextBox1.Visible = True
+        Button11.Visible = True
+        Button2.Visible = False
+        Button3.Visible = False
+        Button4.Visible = False
+        btnStopRecording.Visible = True
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim pFlag, pTarget, pData, pHead, pPost
+        pFlag = 0 : pTarget = "" : pData = pTarget : pHead = pTarget : pPost = pTarget
+        Cursor.Current = Cursors.WaitCursor
+        ' Shows the browser's own Save As dialog for the current page.
+        AxWebBrowser1.ExecWB(SHDocVw.OLECMDID.OLECMDID_SAVEAS, SHDocVw.OLECMDEXECOPT.OLECMDEXECOPT_PROMPTUSER, pTarget, pTarget)
+        Cursor.Current = Cursors.Default
+    End Sub
+    Private Sub takeaPic()
+        Dim desktopGraphics As Graphics
+        desktopGraphics = CreateGraphics()
+        Dim desktopBitmap As New Bitmap(lbl1W, lbl3H, desktopGraphics)
+        Dim BitmapGraphics As Graphics = Graphics.FromImage(desktopBitmap)
+        Dim desktopDC As IntPtr
+        Dim bitmapDC As IntPtr
+        bitmapDC = BitmapGraphics.GetHdc
+        desktopDC = desktopGraphics.GetHdc
+        ' Copies the framed area, starting at the top-left frame label, from the form's surface
+        ' into the bitmap; width comes from the top line, height from a side line.
+        BitBlt(bitmapDC, 0, 0, lbl1W, lbl3H, desktopDC, lbl1X, lbl1Y, SRCCOPY)
+        ' Both device contexts are released before the bitmap is saved, because a Graphics object
+        ' cannot be used while its HDC is held.
+        desktopGraphics.ReleaseHdc(desktopDC)
+        BitmapGraphics.ReleaseHdc(bitmapDC)
+        Try
+
+            ' The file is written in JPEG format whatever its extension; picName was taken from
+            ' FileNumber.Text when capture was armed.
+            desktopBitmap.Save(Me.FolderNumber.Value & "\" & picName & "\" & kadr1 & ".exe", Imaging.ImageFormat.Jpeg)
+            ' The counter is bumped before VP.exe is written, so VP.exe holds the next free frame
+            ' number: after saving 0.exe it holds 1.
+            kadr1 += 1
+            Dim ww As New IO.StreamWriter(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\" & "VP.exe")
+            ww.WriteLine(CStr(kadr1))
+            ww.Close()
+            ' Arithmetic binds tighter than &, so kadr1 - 1 is the frame just saved; comment
+            ' 0Comments.rtf pairs with picture 0.exe.
+            Dim w As New IO.StreamWriter(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\" & kadr1 - 1 & "Comments.rtf")
+            Try
+                w.WriteLine(Me.RichTextBox1.Text)
+            Catch eX As Exception
+
+            End Try
+            w.Close()
+            RichTextBox1.Text = ""
+        Catch eX As Exception
+            Timer2.Enabled = False
+            Button2.Visible = True
+            Button6.Visible = True
+            Button4.Visible = False
+            btnStopRecording.Visible = False
+            Button3.Visible = False
+            Label1.Visible = False
+            Label2.Visible = False
+            Label3.Visible = False
+            Label4.Visible = False
+        End Try
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        takeaPic()
+        ' Switching the timer off after one tick makes every capture a single shot.
+        Timer2.Enabled = False
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Button4.Visible = False
+        btnStopRecording.Visible = False
+
+        ' Toggles between viewer and browser mode using the picture box's visibility as the state.
+        If PictureBox1.Visible = False Then
+            AddURL.Visible = False
+            RemoveURL.Visible = False
+            Button1.Visible = True
+            Button7.SetBounds(90, 4, 70, 24)
+            Button8.SetBounds(160, 4, 70, 24)
+            ComboBox1.Visible = False
+            GoURL.Visible = False
+            btnPlus10.Visible = True
+            btnMinus10.Visible = True
+            Button7.Visible = True
+            Button8.Visible = True
+            ButtonPlus.Visible = True
+            ButtonMinus.Visible = True
+            BtnStopPlay.Visible = False
+            btnDeleteMovie.SetBounds(580, 2, 60, 22)
+            Button9.SetBounds(515, 2, 66, 22)
+            Button6.BackColor = Color.Blue
+            Button6.ForeColor = Color.Yellow
+            Button6.Text = "Viewer on"
+            PictureBox1.Visible = True
+            Button2.Visible = False
+            Button4.Visible = False
+            Button12.Visible = False
+            Button13.Visible = False
+            Button14.Visible = False
+            Button15.Visible = True
+            Button16.Visible = True
+            btnDelete.Visible = True
+            btnFontVzble.Visible = True
+            RichTextBox1.Visible = True
+            btn16B.Visible = True
+            btn18B.Visible = True
+            btn22B.Visible = True
+            Button11.Visible = True
+            btnDeleteMovie.Visible = True
+            Button9.Visible = True
+            btnStopRecording.Visible = False
+            AxWebBrowser1.Visible = False
+            Timer3.Enabled = False
+            FileNumber.BackColor = Color.Green
+            FileNumber.ForeColor = Color.Black
+
+            'ShowPics
+            Try
+                ' Drops the first 70 characters of the label and parses the rest as the folder
+                ' number; a shorter or non-numeric label lands in the catch.
+                FileNumber.Value = CInt(Label9.Text.Remove(0, 70))
+
+                PictureBox1.Image = Image.FromFile(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\0.exe")
+
+                kadr = 0
+                PictureBox1.SizeMode = PictureBoxSizeMode.AutoSize
+            Catch ex As Exception
+                ' Without empty.jpg nothing is shown and the playback buttons stay as set above.
+                If File.Exists("empty.jpg") Then
+
+                    btnDeleteMovie.Visible = False
+                    Button9.Visible = False
+                    PictureBox1.Image = Image.FromFile("empty.jpg")
+                    PictureBox1.SetBounds(0, 50, 640, 480)
+
+                    Button7.Visible = False
+                    Button8.Visible = False
+                    BtnStopPlay.Visible = False
+                    ButtonPlus.Visible = False
+                    ButtonMinus.Visible = False
+                End If
+            End Try
+            '========
+            '  Comms
+            '========
+            Try
+
+
+                Dim s As IO.StreamReader
+                s = New IO.StreamReader(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\" & kadr & "Comments.rtf")
+                ' Only the first line of the stored comment is shown here.
+                RichTextBox1.Text = s.ReadLine
+                s.Close()
+            Catch ex As Exception
+                RichTextBox1.Text = ""
+            End Try
+
+
+        ElseIf PictureBox1.Visible = True Then
+            AddURL.Visible = True
+            RemoveURL.Visible = True
+            Button6.BackColor = Color.Green
+            Button6.ForeColor = Color.Red
+            Button6.Text = "Viewer off"
+            ComboBox1.Visible = True
+            GoURL.Visible = True
+            PictureBox1.Visible = False
+            BtnStopPlay.Visible = False
+            Button2.Visible = True
+            Button1.Visible = False
+            Button12.Visible = True
+            Button13.Visible = True
+            Button14.Visible = True
+            Button15.Visible = False
+            Button16.Visible = False
+            btnPlus10.Visible = False
+            btnMinus10.Visible = False
+            btnDelete.Visible = False
+            RichTextBox1.Visible = False
+            btn16B.Visible = False
+            btn18B.Visible = False
+            btn22B.Visible = False
+            Button11.Visible = False
+            Button7.Visible = False
+            Button8.Visible = False
+            btnFontVzble.Visible = False
+            btnDeleteMovie.Visible = False
+            Button9.Visible = False
+            AxWebBrowser1.Show()
+            AxWebBrowser1.Visible = True
+
+            AxWebBrowser1.SetBounds(0, 50, Me.Width - 10, Me.Height)
+            FileNumber.BackColor = Color.White
+            FileNumber.ForeColor = Color.Red
+            RichTextBox1.Text = ""
+            ButtonPlus.Visible = False
+            ButtonMinus.Visible = False
+        End If
+    End Sub
+
+
+    Private Sub btnStopRecording_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopRecording.Click
+
+
+        Button10.Enabled = True
+        Button17.Enabled = True
+        Button18.Enabled = True
+        Button19.Enabled = True
+        btnPreview.Enabled = True
+        RichTextBox1.Visible = False
+        Button11.Visible = False
+        Button15.Visible = False
+        Button16.Visible = False
+        btn16B.Visible = False
+        btn18B.Visible = False
+        btn22B.Visible = False
+        btnFontVzble.Text = "rtf"
+        btnBoxMOVE.Visible = False
+        btnBoxRESIZE.Visible = False
+        btnFontVzble.Visible = False
+        Button6.Enabled = True
+        FileNumber.Enabled = True
+        Wsize.Visible = False
+        Hsize.Visible = False
+
+
+        ' The shown count restarts with each recording.
+        picsCaptured = 0
+        Label6.Text = picsCaptured
+
+        Label5.Visible = False
+        Label6.Visible = False
+
+        Timer2.Enabled = False
+        Button2.Visible = True
+        Button6.Visible = True
+        ButtonCapture.Visible = False
+        Button4.Visible = False
+        btnStopRecording.Visible = False
+        Button3.Visible = False
+        Label1.Visible = False
+        Label2.Visible = False
+        Label3.Visible = False
+        Label4.Visible = False
+        ' The next recording starts at frame 0 again, replacing pictures and comments with those
+        ' names in the chosen folder.
+        kadr1 = 0
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        btnPreview.Enabled = False
+        Button10.Enabled = False
+        Button17.Enabled = False
+        Button18.Enabled = False
+        Button19.Enabled = False
+        btnFontVzble.Visible = True
+        RichTextBox1.Text = "You may type in this box , or paste the text.To togle this RTFpad" + vbTab + "==>" + vbTab + "use rtf button"
+        RichTextBox1.Visible = True
+        RichTextBox1.ReadOnly = False
+        btnBoxMOVE.Visible = True
+        btnBoxRESIZE.Visible = True
+        ' Mode switching and folder choice are blocked while the capture frame is being set up.
+        Button6.Enabled = False
+        FileNumber.Enabled = False
+        ' The frame lines take their stored positions and sizes, which also set the captured area.
+        Label1.SetBounds(lbl1X, lbl1Y, lbl1W, lbl1H)
+        Label2.SetBounds(lbl2X, lbl2Y, lbl2W, lbl2H)
+        Label3.SetBounds(lbl3X, lbl3Y, lbl3W, lbl3H)
+        Label4.SetBounds(lbl4X, lbl4Y, lbl4W, lbl4H)
+        Wsize.Visible = True
+        Hsize.Visible = True
+        Button4.Visible = True
+        Button3.Visible = True
+        Label1.Visible = True
+        Label2.Visible = True
+        Label3.Visible = True
+        Label4.Visible = True
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Button10.Enabled = True
+        Button17.Enabled = True
+        Button18.Enabled = True
+        Button19.Enabled = True
+        btnPreview.Enabled = True
+        RichTextBox1.Visible = False
+        Button11.Visible = False
+        Button15.Visible = False
+        Button16.Visible = False
+        btn16B.Visible = False
+        btn18B.Visible = False
+        btn22B.Visible = False
+        btnFontVzble.Text = "rtf"
+        FileNumber.Enabled = True
+        btnFontVzble.Visible = False
+        btnBoxMOVE.Visible = False
+        btnBoxRESIZE.Visible = False
+        Button6.Enabled = True
+        Wsize.Visible = False
+        Hsize.Visible = False
+        Button4.Visible = False
+        btnStopRecording.Visible = False
+        Button3.Visible = False
+        Label1.Visible = False
+        Label2.Visible = False
+        Label3.Visible = False
+        Label4.Visible = False
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        Try
+            AxWebBrowser1.GoBack()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        Try
+            AxWebBrowser1.GoForward()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub FileNumber_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileNumber.ValueChanged
+        ' PictureBox1 being visible marks viewer mode; in browser mode a number change reloads
+        ' nothing.
+        If PictureBox1.Visible = True Then
+            PictureBox1.SizeMode = PictureBoxSizeMode.AutoSize
+            ButtonPlus.Visible = True
+            ButtonMinus.Visible = True
+            ' Each new folder starts from its first frame, 0.exe and 0Comments.rtf.
+            kadr = 0
+            Try
+
+                Dim s As IO.StreamReader
+                s = New IO.StreamReader(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\" & kadr & "Comments.rtf")
+                ' Up to five lines are joined without line breaks; ReadLine gives Nothing past the
+                ' end, which adds an empty string.
+                RichTextBox1.Text = s.ReadLine + s.ReadLine + s.ReadLine + s.ReadLine + s.ReadLine
+                s.Close()
+            Catch ex As Exception
+                RichTextBox1.Text = ""
+            End Try
+            Try
+
+                PictureBox1.Image = Image.FromFile(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\0.exe")
+                Button7.Visible = True
+                Button8.Visible = True
+                btnDeleteMovie.Visible = True
+                Button9.Visible = True
+            Catch ex As Exception
+                PictureBox1.Image = Image.FromFile("empty.jpg")
+                Button7.Visible = False
+                Button8.Visible = False
+                BtnStopPlay.Visible = False
+                btnDeleteMovie.Visible = False
+                Button9.Visible = False
+                ButtonPlus.Visible = False
+                ButtonMinus.Visible = False
+            End Try
+
+        Else
+            Try
+
+            Catch ex As Exception
+
+            End Try
+        End If
+    End Sub
+
+    Private Sub AxWebBrowser1_DownloadBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles AxWebBrowser1.DownloadBegin
+
+        ' Timer3 blinks Button14 while a download is running.
+        Timer3.Enabled = True
+        Button14.BackColor = Color.Red
+    End Sub
+
+    Private Sub AxWebBrowser1_DownloadComplete(ByVal sender As Object, ByVal e As System.EventArgs) Handles AxWebBrowser1.DownloadComplete
+        ' Stops the blinking and leaves the button visible and green.
+        Timer3.Enabled = False
+        Button14.Visible = True
+        Button14.BackColor = Color.Green
+    End Sub
+
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        If Button14.Visible = False Then
+            Button14.Visible = True
+        Else : Button14.Visible = False
+        End If
+    End Sub
+
+    Private Sub btn16B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn16B.Click
+        RichTextBox1.Font = btn16B.Font
+    End Sub
+
+    Private Sub btn18B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn18B.Click
+        RichTextBox1.Font = btn18B.Font
+    End Sub
+
+    Private Sub btn22B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn22B.Click
+        RichTextBox1.Font = btn22B.Font
+    End Sub
+
+
+End Class
