@@ -462,6 +462,31 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    Private Sub GoURL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoURL.Click
+        Cursor.Current = Cursors.WaitCursor
+        AxWebBrowser1.Navigate(ComboBox1.Text, 0, "", "", "")
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub AddURL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddURL.Click
+        ComboBox1.Items.Add(ComboBox1.Text)
+        SaveList(ComboBox1, "URLs.exe")
+    End Sub
+
+    Private Sub RemoveURL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveURL.Click
+        ComboBox1.Items.Remove(ComboBox1.Text)
+        SaveList(ComboBox1, "URLs.exe")
+    End Sub
+
+    ' Writes a list one entry a line, the way Form1_Load reads it back at start.
+    Private Sub SaveList(ByVal list As ComboBox, ByVal fileName As String)
+        Dim w As New IO.StreamWriter(fileName)
+        For Each txt As String In list.Items
+            w.WriteLine(txt)
+        Next
+        w.Close()
+    End Sub
+
     Private Sub FileNumber_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileNumber.ValueChanged
         ' PictureBox1 being visible marks viewer mode; in browser mode a number change reloads
         ' nothing.
