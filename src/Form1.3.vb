@@ -205,6 +205,14 @@ Partial Public Class Form1
         Timer2.Enabled = False
     End Sub
 
+    Private Sub ButtonCapture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCapture.Click
+        CountPicture(ButtonCapture)
+        picsCaptured += 1
+        Label6.Text = picsCaptured
+        ' Timer2 takes the picture on its next tick.
+        Timer2.Enabled = True
+    End Sub
+
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Button4.Visible = False
         btnStopRecording.Visible = False
@@ -414,6 +422,77 @@ Partial Public Class Form1
         Label2.Visible = True
         Label3.Visible = True
         Label4.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Lays the frame out from its top-left (lbl1X, lbl1Y) and its size (lbl1W by lbl3H), with the
+    ''' move handle on its top-left corner and the resize handle on its bottom-right corner.
+    ''' </summary>
+    Private Sub PlaceFrame()
+        lbl2X = lbl1X : lbl3X = lbl1X : lbl4X = lbl1X + lbl1W - 1
+        lbl3Y = lbl1Y : lbl4Y = lbl1Y + 1 : lbl2Y = lbl1Y + lbl3H - 1
+        lbl2W = lbl1W : lbl4H = lbl3H
+        Label1.SetBounds(lbl1X, lbl1Y, lbl1W, lbl1H)
+        Label2.SetBounds(lbl2X, lbl2Y, lbl2W, lbl2H)
+        Label3.SetBounds(lbl3X, lbl3Y, lbl3W, lbl3H)
+        Label4.SetBounds(lbl4X, lbl4Y, lbl4W, lbl4H)
+        btnBoxMOVE.Location = New Point(lbl1X + 2, lbl1Y)
+        btnBoxRESIZE.Location = New Point(lbl1X + lbl1W - btnBoxRESIZE.Width, lbl1Y + lbl3H - btnBoxRESIZE.Height)
+    End Sub
+
+    Private Sub Wsize_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Wsize.ValueChanged
+        lbl1W = Wsize.Value
+        PlaceFrame()
+    End Sub
+
+    Private Sub Hsize_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hsize.ValueChanged
+        lbl3H = Hsize.Value
+        PlaceFrame()
+    End Sub
+
+    ' While a handle is held down its timer makes the frame follow the pointer.
+    Private Sub btnBoxMOVE_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnBoxMOVE.MouseDown
+        Timer11.Enabled = True
+    End Sub
+
+    Private Sub btnBoxMOVE_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnBoxMOVE.MouseUp
+        Timer11.Enabled = False
+    End Sub
+
+    Private Sub btnBoxRESIZE_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnBoxRESIZE.MouseDown
+        Timer12.Enabled = True
+    End Sub
+
+    Private Sub btnBoxRESIZE_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnBoxRESIZE.MouseUp
+        Timer12.Enabled = False
+    End Sub
+
+    Private Sub Timer11_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer11.Tick
+        Dim p As Point = PointToClient(MousePosition)
+        lbl1X = p.X
+        lbl1Y = p.Y
+        PlaceFrame()
+    End Sub
+
+    Private Sub Timer12_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer12.Tick
+        Dim p As Point = PointToClient(MousePosition)
+        ' The bottom-right corner lies at (lbl1X + W - 1, lbl1Y + H - 1).
+        Wsize.Value = Math.Min(Math.Max(p.X - lbl1X + 1, Wsize.Minimum), Wsize.Maximum)
+        Hsize.Value = Math.Min(Math.Max(p.Y - lbl1Y + 1, Hsize.Minimum), Hsize.Maximum)
+    End Sub
+
+    Private Sub btnFontVzble_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFontVzble.Click
+        ' The pad and its font buttons are hidden or shown together; "rtf" marks the pad as shown.
+        Dim show As Boolean = Not RichTextBox1.Visible
+        RichTextBox1.Visible = show
+        btn16B.Visible = show
+        btn18B.Visible = show
+        btn22B.Visible = show
+        If show Then btnFontVzble.Text = "rtf" Else btnFontVzble.Text = "RTF"
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        RichTextBox1.Paste(DataFormats.GetFormat(DataFormats.Text))
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

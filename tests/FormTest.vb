@@ -36,6 +36,18 @@ Public MustInherit Class FormTest
         End While
     End Sub
 
+    ' Presses or releases the left mouse button on a control, through the control's own events.
+    Protected Shared Sub Mouse(ByVal c As Control, ByVal down As Boolean)
+        Dim name As String = If(down, "OnMouseDown", "OnMouseUp")
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+    End Sub
+
+    Protected Shared Function PictureSize(ByVal fileName As String) As Size
+        Using img As Image = Image.FromFile(fileName)
+            Return img.Size
+        End Using
+    End Function
+
     Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not TypeOf f Is WBrowzer.Form1 AndAlso f.Modal Then
