@@ -613,6 +613,137 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ' Reads the number of the recording's last picture: VP.exe holds the next free number.
+    Private Sub ReadLastFrame()
+        Dim s As New IO.StreamReader(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\VP.exe")
+        LastFrame = s.ReadLine() - 1
+        s.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Shows picture k of the chosen recording at its own size, with its comment, kept between the
+    ''' first picture and the last one that VP.exe counts. Without a recording nothing changes.
+    ''' </summary>
+    Private Sub ShowPicture(ByVal k As Integer)
+        Try
+            ReadLastFrame()
+            k = Math.Max(0, Math.Min(k, LastFrame))
+            PictureBox1.Image = Image.FromFile(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\" & k & ".exe")
+            PictureBox1.SizeMode = PictureBoxSizeMode.AutoSize
+            kadr = k
+        Catch ex As Exception
+            Exit Sub
+        End Try
+        Try
+            Dim s As IO.StreamReader
+            s = New IO.StreamReader(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\" & kadr & "Comments.rtf")
+            RichTextBox1.Text = s.ReadLine + s.ReadLine + s.ReadLine + s.ReadLine + s.ReadLine
+            s.Close()
+        Catch ex As Exception
+            RichTextBox1.Text = ""
+        End Try
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        ShowPicture(kadr - 1)
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        ShowPicture(kadr + 1)
+    End Sub
+
+    Private Sub btnMinus10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinus10.Click
+        ShowPicture(kadr - 10)
+    End Sub
+
+    Private Sub btnPlus10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlus10.Click
+        ShowPicture(kadr + 10)
+    End Sub
+
+    ' Shows the picture stretched to its shown size times factor.
+    Private Sub Zoom(ByVal factor As Double)
+        Dim shown As Size = PictureBox1.Size
+        PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
+        PictureBox1.Size = New Size(shown.Width * factor, shown.Height * factor)
+    End Sub
+
+    Private Sub ButtonPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPlus.Click
+        Zoom(1.25)
+    End Sub
+
+    Private Sub ButtonMinus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMinus.Click
+        Zoom(0.8)
+    End Sub
+
+    ' rotate 90: only the shown picture turns; its file stays as it is.
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        PictureBox1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
+        PictureBox1.Size = New Size(PictureBox1.Height, PictureBox1.Width)
+        PictureBox1.Refresh()
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        RichTextBox1.ReadOnly = False
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Dim w As New IO.StreamWriter(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\" & kadr & "Comments.rtf")
+        w.WriteLine(Me.RichTextBox1.Text)
+        w.Close()
+        RichTextBox1.ReadOnly = True
+    End Sub
+
+    ' delete pic: the pictures and comments after the shown one move down a number.
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Dim movie As String = Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\"
+        Try
+            ReadLastFrame()
+            ' The shown picture's file is released before it is deleted.
+            PictureBox1.Image.Dispose()
+            File.Delete(movie & kadr & ".exe")
+            File.Delete(movie & kadr & "Comments.rtf")
+            For k As Integer = kadr + 1 To LastFrame
+                File.Move(movie & k & ".exe", movie & k - 1 & ".exe")
+                File.Move(movie & k & "Comments.rtf", movie & k - 1 & "Comments.rtf")
+            Next
+            Dim ww As New IO.StreamWriter(movie & "VP.exe")
+            ww.WriteLine(CStr(LastFrame))
+            ww.Close()
+        Catch ex As Exception
+        End Try
+        If LastFrame > 0 Then
+            ShowPicture(kadr)
+        Else
+            FileNumber_ValueChanged(sender, e)
+        End If
+    End Sub
+
+    ' delete all: every picture and comment of the recording, and its VP.exe.
+    Private Sub btnDeleteMovie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteMovie.Click
+        Dim movie As String = Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\"
+        Try
+            ReadLastFrame()
+            PictureBox1.Image.Dispose()
+            For k As Integer = 0 To LastFrame
+                File.Delete(movie & k & ".exe")
+                File.Delete(movie & k & "Comments.rtf")
+            Next
+            File.Delete(movie & "VP.exe")
+        Catch ex As Exception
+        End Try
+        FileNumber_ValueChanged(sender, e)
+    End Sub
+
+    ' Print  picture: a print preview of the shown picture, printed from there.
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        PrintPreviewDialog1.Document = printPicture
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    Private Sub printPicture_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles printPicture.PrintPage
+        e.Graphics.DrawImage(PictureBox1.Image, e.MarginBounds.Location)
+    End Sub
+
     Private Sub AxWebBrowser1_DownloadBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles AxWebBrowser1.DownloadBegin
 
         ' Timer3 blinks Button14 while a download is running.
