@@ -675,8 +675,12 @@ Partial Public Class Form1
         Zoom(0.8)
     End Sub
 
-    ' rotate 90: only the shown picture turns; its file stays as it is.
+    ' rotate 90: only the shown picture turns; its file stays as it is. A copy is turned, since
+    ' libgdiplus cannot turn a drawn picture read from a file; the loaded one releases its file.
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim loaded As Image = PictureBox1.Image
+        PictureBox1.Image = New Bitmap(loaded)
+        loaded.Dispose()
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         PictureBox1.Size = New Size(PictureBox1.Height, PictureBox1.Width)
         PictureBox1.Refresh()
@@ -700,6 +704,7 @@ Partial Public Class Form1
             ReadLastFrame()
             ' The shown picture's file is released before it is deleted.
             PictureBox1.Image.Dispose()
+            PictureBox1.Image = Nothing
             File.Delete(movie & kadr & ".exe")
             File.Delete(movie & kadr & "Comments.rtf")
             For k As Integer = kadr + 1 To LastFrame
@@ -724,6 +729,7 @@ Partial Public Class Form1
         Try
             ReadLastFrame()
             PictureBox1.Image.Dispose()
+            PictureBox1.Image = Nothing
             For k As Integer = 0 To LastFrame
                 File.Delete(movie & k & ".exe")
                 File.Delete(movie & k & "Comments.rtf")

@@ -59,8 +59,13 @@ Public Class ViewerTests
         Assert.Equal(New Size(80, 48), f.PictureBox1.Size)
         f.Button8.PerformClick()
         Shows(f, 1)
+        ' Drawn first, as the screen does: libgdiplus cannot turn a drawn picture read from a file.
+        f.PictureBox1.Refresh()
         f.Button1.PerformClick()
         Assert.Equal(New Size(60, 101), f.PictureBox1.Size)
+        Assert.Equal(New Size(60, 101), f.PictureBox1.Image.Size)
+        f.Button1.PerformClick()
+        Assert.Equal(New Size(101, 60), f.PictureBox1.Size)
         Assert.Equal(New Size(101, 60), PictureSize("1\1\1.exe"))
     End Sub
 
@@ -88,6 +93,7 @@ Public Class ViewerTests
         Shows(f, 2)
         f.Button9.PerformClick()
         Shows(f, 0)
+        f.ButtonMinus.PerformClick()
         f.Button9.PerformClick()
         Assert.Equal("0", File.ReadAllText("1\1\VP.exe").Trim())
         Assert.False(File.Exists("1\1\0.exe") Or f.Button8.Visible Or f.Button9.Visible)
@@ -97,6 +103,7 @@ Public Class ViewerTests
     <Fact>
     Public Sub DeleteAllLeavesNothingOfTheRecording()
         Dim f = View(3)
+        f.ButtonPlus.PerformClick()
         f.btnDeleteMovie.PerformClick()
         Assert.Equal({"1\FileNames.exe", "9\12\2O.exe", "empty.jpg"}, Directory.GetFiles(".").Select(Function(n) Path.GetFileName(n)).OrderBy(Function(n) n, StringComparer.Ordinal))
         Assert.False(f.Button7.Visible Or f.btnDeleteMovie.Visible)
