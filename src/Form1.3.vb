@@ -164,6 +164,8 @@ Partial Public Class Form1
         ' cannot be used while its HDC is held.
         desktopGraphics.ReleaseHdc(desktopDC)
         BitmapGraphics.ReleaseHdc(bitmapDC)
+        desktopGraphics.Dispose()
+        BitmapGraphics.Dispose()
         Try
 
             ' The file is written in JPEG format whatever its extension; picName was taken from
@@ -196,7 +198,11 @@ Partial Public Class Form1
             Label2.Visible = False
             Label3.Visible = False
             Label4.Visible = False
+            ' The recording ends as DONE ends it, and the user is told why.
+            btnStopRecording_Click_1(Nothing, Nothing)
+            MessageBox.Show("Can't save the picture: " & eX.Message)
         End Try
+        desktopBitmap.Dispose()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
@@ -575,6 +581,9 @@ Partial Public Class Form1
             ButtonMinus.Visible = True
             ' Each new folder starts from its first frame, 0.exe and 0Comments.rtf.
             kadr = 0
+            ' The earlier folder's picture is released, so its file is not held open.
+            If Not PictureBox1.Image Is Nothing Then PictureBox1.Image.Dispose()
+            PictureBox1.Image = Nothing
             Try
 
                 Dim s As IO.StreamReader
@@ -594,7 +603,7 @@ Partial Public Class Form1
                 btnDeleteMovie.Visible = True
                 Button9.Visible = True
             Catch ex As Exception
-                PictureBox1.Image = Image.FromFile("empty.jpg")
+                If File.Exists("empty.jpg") Then PictureBox1.Image = Image.FromFile("empty.jpg")
                 Button7.Visible = False
                 Button8.Visible = False
                 BtnStopPlay.Visible = False
@@ -628,7 +637,9 @@ Partial Public Class Form1
         Try
             ReadLastFrame()
             k = Math.Max(0, Math.Min(k, LastFrame))
+            Dim shown As Image = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(Me.FolderNumber.Value & "\" & Me.FileNumber.Value & "\" & k & ".exe")
+            If Not shown Is Nothing Then shown.Dispose()
             PictureBox1.SizeMode = PictureBoxSizeMode.AutoSize
             kadr = k
         Catch ex As Exception

@@ -34,6 +34,7 @@ Partial Public Class Form1
             If Not components Is Nothing Then
                 components.Dispose()
             End If
+            G.Dispose()
         End If
         ' Runs on both paths so the base form always releases its own resources.
         MyBase.Dispose(disposing)

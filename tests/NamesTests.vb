@@ -40,6 +40,11 @@ Public Class NamesTests
         Assert.Equal(2D, f.FileNumber.Value)
         Assert.Equal(Entry("b", 2), f.Label9.Text)
         Assert.Equal(New Size(130, 60), f.PictureBox1.Size)
+        ' Recording 1 has no pictures, and without empty.jpg the box is left empty.
+        File.Delete("empty.jpg")
+        f.ComboBox2.SelectedIndex = 0
+        Assert.False(f.Button7.Visible Or f.btnDeleteMovie.Visible)
+        Assert.Null(f.PictureBox1.Image)
     End Sub
 
     <Fact>
