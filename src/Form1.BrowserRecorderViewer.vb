@@ -93,12 +93,10 @@ Partial Public Class Form1
         SuggestWidth = Me.Width - 12
         SuggestHeight = Me.Height - 74
         AxWebBrowser1.SetBounds(0, 50, SuggestWidth, SuggestHeight)
-        Dim pFlag, pTarget, pData, pHead, pPost
         ' The flag is zero and the target, header and post-data arguments are empty, so the page
         ' opens as a plain navigation in this control.
-        pFlag = 0 : pTarget = "" : pData = pTarget : pHead = pTarget : pPost = pTarget
         Cursor.Current = Cursors.WaitCursor
-        AxWebBrowser1.Navigate("www.yahoo.com", pFlag, pTarget, pHead, pPost)
+        AxWebBrowser1.Navigate("www.yahoo.com", 0, "", "", "")
         Cursor.Current = Cursors.Default
         Label1.SetBounds(lbl1X, lbl1Y, 480, 2)
         Label2.SetBounds(lbl2X, lbl2Y, 480, 2)
@@ -115,10 +113,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim pFlag, pTarget, pData, pHead, pPost
-        pFlag = 0 : pTarget = "" : pData = pTarget : pHead = pTarget : pPost = pTarget
         Cursor.Current = Cursors.WaitCursor
-        AxWebBrowser1.Navigate("www.youtube.com", pFlag, pTarget, pHead, pPost)
+        AxWebBrowser1.Navigate("www.youtube.com", 0, "", "", "")
         Cursor.Current = Cursors.Default
     End Sub
 
@@ -141,11 +137,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim pFlag, pTarget, pData, pHead, pPost
-        pFlag = 0 : pTarget = "" : pData = pTarget : pHead = pTarget : pPost = pTarget
         Cursor.Current = Cursors.WaitCursor
         ' Shows the browser's own Save As dialog for the current page.
-        AxWebBrowser1.ExecWB(SHDocVw.OLECMDID.OLECMDID_SAVEAS, SHDocVw.OLECMDEXECOPT.OLECMDEXECOPT_PROMPTUSER, pTarget, pTarget)
+        AxWebBrowser1.ExecWB(SHDocVw.OLECMDID.OLECMDID_SAVEAS, SHDocVw.OLECMDEXECOPT.OLECMDEXECOPT_PROMPTUSER, "", "")
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub takeaPic()
