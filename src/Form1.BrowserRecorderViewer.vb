@@ -98,10 +98,10 @@ Partial Public Class Form1
         Cursor.Current = Cursors.WaitCursor
         AxWebBrowser1.Navigate("www.yahoo.com", 0, "", "", "")
         Cursor.Current = Cursors.Default
-        Label1.SetBounds(lbl1X, lbl1Y, 480, 2)
-        Label2.SetBounds(lbl2X, lbl2Y, 480, 2)
-        Label3.SetBounds(lbl3X, lbl3Y, 2, 360)
-        Label4.SetBounds(lbl4X, lbl4Y, 2, 360)
+        Label1.SetBounds(lbl1X, lbl1Y, lbl1W, lbl1H)
+        Label2.SetBounds(lbl2X, lbl2Y, lbl2W, lbl2H)
+        Label3.SetBounds(lbl3X, lbl3Y, lbl3W, lbl3H)
+        Label4.SetBounds(lbl4X, lbl4Y, lbl4W, lbl4H)
         ' These buttons are parked above the form's top edge until viewer mode moves them into
         ' place.
         btnDeleteMovie.SetBounds(100, -50, 2, 36)
