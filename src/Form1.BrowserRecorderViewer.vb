@@ -607,12 +607,6 @@ Partial Public Class Form1
                 ButtonMinus.Visible = False
             End Try
 
-        Else
-            Try
-
-            Catch ex As Exception
-
-            End Try
         End If
     End Sub
 
