@@ -143,28 +143,28 @@ Partial Public Class Form1
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub takeaPic()
-        Dim desktopGraphics As Graphics
-        desktopGraphics = CreateGraphics()
-        Dim desktopBitmap As New Bitmap(lbl1W, lbl3H, desktopGraphics)
-        Dim BitmapGraphics As Graphics = Graphics.FromImage(desktopBitmap)
-        Dim desktopDC As IntPtr
+        Dim formGraphics As Graphics
+        formGraphics = CreateGraphics()
+        Dim frameBitmap As New Bitmap(lbl1W, lbl3H, formGraphics)
+        Dim BitmapGraphics As Graphics = Graphics.FromImage(frameBitmap)
+        Dim formDC As IntPtr
         Dim bitmapDC As IntPtr
         bitmapDC = BitmapGraphics.GetHdc
-        desktopDC = desktopGraphics.GetHdc
+        formDC = formGraphics.GetHdc
         ' Copies the framed area, starting at the top-left frame label, from the form's surface
         ' into the bitmap; width comes from the top line, height from a side line.
-        BitBlt(bitmapDC, 0, 0, lbl1W, lbl3H, desktopDC, lbl1X, lbl1Y, SRCCOPY)
+        BitBlt(bitmapDC, 0, 0, lbl1W, lbl3H, formDC, lbl1X, lbl1Y, SRCCOPY)
         ' Both device contexts are released before the bitmap is saved, because a Graphics object
         ' cannot be used while its HDC is held.
-        desktopGraphics.ReleaseHdc(desktopDC)
+        formGraphics.ReleaseHdc(formDC)
         BitmapGraphics.ReleaseHdc(bitmapDC)
-        desktopGraphics.Dispose()
+        formGraphics.Dispose()
         BitmapGraphics.Dispose()
         Try
 
             ' The file is written in JPEG format whatever its extension; picName was taken from
             ' FileNumber.Text when capture was armed.
-            desktopBitmap.Save(Me.FolderNumber.Value & "\" & picName & "\" & kadr1 & ".exe", Imaging.ImageFormat.Jpeg)
+            frameBitmap.Save(Me.FolderNumber.Value & "\" & picName & "\" & kadr1 & ".exe", Imaging.ImageFormat.Jpeg)
             ' The counter is bumped before VP.exe is written, so VP.exe holds the next free frame
             ' number: after saving 0.exe it holds 1.
             kadr1 += 1
@@ -196,7 +196,7 @@ Partial Public Class Form1
             btnStopRecording_Click_1(Nothing, Nothing)
             MessageBox.Show("Can't save the picture: " & eX.Message)
         End Try
-        desktopBitmap.Dispose()
+        frameBitmap.Dispose()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
